@@ -1,0 +1,3 @@
+Public Class komunikaty_laczenie
+
+End Class
