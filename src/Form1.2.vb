@@ -70,6 +70,10 @@ Partial Public Class Form1
         End Try
     End Sub
 
+    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
+        wykres.Show()
+    End Sub
+
     ''' <summary>
     ''' The command is sent followed by a carriage return. Any failure, including a closed port, is
     ''' silently dropped.
