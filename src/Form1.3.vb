@@ -139,7 +139,7 @@ Partial Public Class Form1
                     zaplon.Text = (CInt("&H" & (wartosci(i).Replace(Chr(10), "")).Substring(5, wartosci(i).Length - 5).Replace(" ", "")) / 2) - 64
                     instrukcja = ""
                 ElseIf wartosci(i).IndexOf("41 0F") > -1 Then
-                    zaplon.Text = CInt("&H" & (wartosci(i).Replace(Chr(10), "")).Substring(5, wartosci(i).Length - 5).Replace(" ", "")) - 40
+                    temppow.Text = CInt("&H" & (wartosci(i).Replace(Chr(10), "")).Substring(5, wartosci(i).Length - 5).Replace(" ", "")) - 40
                     instrukcja = ""
                 ElseIf wartosci(i).IndexOf("41 10") > -1 Then
                     Dim rozwaz() As String
@@ -293,12 +293,12 @@ Partial Public Class Form1
                 ElseIf wartosci(i).IndexOf("41 22") > -1 Then
                     Dim rozwaz() As String
                     rozwaz = (wartosci(i).Replace(Chr(10), "")).Substring(5, wartosci(i).Length - 5).Trim.Split(" ")
-                    kolproz.Text = (CInt("&H" & rozwaz(0)) * 256) + (CInt("&H" & rozwaz(1)) * 0.079)
+                    kolproz.Text = ((CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1))) * 0.079
                     instrukcja = ""
                 ElseIf wartosci(i).IndexOf("41 23") > -1 Then
                     Dim rozwaz() As String
                     rozwaz = (wartosci(i).Replace(Chr(10), "")).Substring(5, wartosci(i).Length - 5).Trim.Split(" ")
-                    bezposredniwtr.Text = (CInt("&H" & rozwaz(0)) * 256) + (CInt("&H" & rozwaz(1)) * 10)
+                    bezposredniwtr.Text = ((CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1))) * 10
                     instrukcja = ""
 
 
@@ -308,53 +308,53 @@ Partial Public Class Form1
                     rozwaz = (wartosci(i).Replace(Chr(10), "")).Substring(5, wartosci(i).Length - 5).Trim.Split(" ")
                     ' These replies need four byte tokens. rozwaz(2) and rozwaz(3) throw if fewer
                     ' arrived, and the outer Try ends the tick.
-                    o2s1prop1.Text = (CInt("&H" & rozwaz(0)) * 256) + (CInt("&H" & rozwaz(1)) * 2) / 65535
-                    o2s1nap1.Text = (CInt("&H" & rozwaz(2)) * 256) + (CInt("&H" & rozwaz(3)) * 8) / 65535
+                    o2s1prop1.Text = ((CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1))) * 2 / 65535
+                    o2s1nap1.Text = ((CInt("&H" & rozwaz(2)) * 256) + CInt("&H" & rozwaz(3))) * 8 / 65535
                     instrukcja = ""
 
 
                 ElseIf wartosci(i).IndexOf("41 25") > -1 Then
                     Dim rozwaz() As String
                     rozwaz = (wartosci(i).Replace(Chr(10), "")).Substring(5, wartosci(i).Length - 5).Trim.Split(" ")
-                    o2s2prop1.Text = (CInt("&H" & rozwaz(0)) * 256) + (CInt("&H" & rozwaz(1)) * 2) / 65535
-                    o2s2nap1.Text = (CInt("&H" & rozwaz(2)) * 256) + (CInt("&H" & rozwaz(3)) * 8) / 65535
+                    o2s2prop1.Text = ((CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1))) * 2 / 65535
+                    o2s2nap1.Text = ((CInt("&H" & rozwaz(2)) * 256) + CInt("&H" & rozwaz(3))) * 8 / 65535
                     instrukcja = ""
                 ElseIf wartosci(i).IndexOf("41 26") > -1 Then
                     Dim rozwaz() As String
                     rozwaz = (wartosci(i).Replace(Chr(10), "")).Substring(5, wartosci(i).Length - 5).Trim.Split(" ")
-                    o2s3prop1.Text = (CInt("&H" & rozwaz(0)) * 256) + (CInt("&H" & rozwaz(1)) * 2) / 65535
-                    o2s3nap1.Text = (CInt("&H" & rozwaz(2)) * 256) + (CInt("&H" & rozwaz(3)) * 8) / 65535
+                    o2s3prop1.Text = ((CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1))) * 2 / 65535
+                    o2s3nap1.Text = ((CInt("&H" & rozwaz(2)) * 256) + CInt("&H" & rozwaz(3))) * 8 / 65535
                     instrukcja = ""
                 ElseIf wartosci(i).IndexOf("41 27") > -1 Then
                     Dim rozwaz() As String
                     rozwaz = (wartosci(i).Replace(Chr(10), "")).Substring(5, wartosci(i).Length - 5).Trim.Split(" ")
-                    o2s4prop1.Text = (CInt("&H" & rozwaz(0)) * 256) + (CInt("&H" & rozwaz(1)) * 2) / 65535
-                    o2s4nap1.Text = (CInt("&H" & rozwaz(2)) * 256) + (CInt("&H" & rozwaz(3)) * 8) / 65535
+                    o2s4prop1.Text = ((CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1))) * 2 / 65535
+                    o2s4nap1.Text = ((CInt("&H" & rozwaz(2)) * 256) + CInt("&H" & rozwaz(3))) * 8 / 65535
                     instrukcja = ""
                     'O2s5p1,O2s6p1,O2s7p1,O2s8p1
                 ElseIf wartosci(i).IndexOf("41 28") > -1 Then
                     Dim rozwaz() As String
                     rozwaz = (wartosci(i).Replace(Chr(10), "")).Substring(5, wartosci(i).Length - 5).Trim.Split(" ")
-                    o2s5prop1.Text = (CInt("&H" & rozwaz(0)) * 256) + (CInt("&H" & rozwaz(1)) * 2) / 65535
-                    o2s5nap1.Text = (CInt("&H" & rozwaz(2)) * 256) + (CInt("&H" & rozwaz(3)) * 8) / 65535
+                    o2s5prop1.Text = ((CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1))) * 2 / 65535
+                    o2s5nap1.Text = ((CInt("&H" & rozwaz(2)) * 256) + CInt("&H" & rozwaz(3))) * 8 / 65535
                     instrukcja = ""
                 ElseIf wartosci(i).IndexOf("41 29") > -1 Then
                     Dim rozwaz() As String
                     rozwaz = (wartosci(i).Replace(Chr(10), "")).Substring(5, wartosci(i).Length - 5).Trim.Split(" ")
-                    o2s6prop1.Text = (CInt("&H" & rozwaz(0)) * 256) + (CInt("&H" & rozwaz(1)) * 2) / 65535
-                    o2s6nap1.Text = (CInt("&H" & rozwaz(2)) * 256) + (CInt("&H" & rozwaz(3)) * 8) / 65535
+                    o2s6prop1.Text = ((CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1))) * 2 / 65535
+                    o2s6nap1.Text = ((CInt("&H" & rozwaz(2)) * 256) + CInt("&H" & rozwaz(3))) * 8 / 65535
                     instrukcja = ""
                 ElseIf wartosci(i).IndexOf("41 2A") > -1 Then
                     Dim rozwaz() As String
                     rozwaz = (wartosci(i).Replace(Chr(10), "")).Substring(5, wartosci(i).Length - 5).Trim.Split(" ")
-                    o2s7prop1.Text = (CInt("&H" & rozwaz(0)) * 256) + (CInt("&H" & rozwaz(1)) * 2) / 65535
-                    o2s7nap1.Text = (CInt("&H" & rozwaz(2)) * 256) + (CInt("&H" & rozwaz(3)) * 8) / 65535
+                    o2s7prop1.Text = ((CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1))) * 2 / 65535
+                    o2s7nap1.Text = ((CInt("&H" & rozwaz(2)) * 256) + CInt("&H" & rozwaz(3))) * 8 / 65535
                     instrukcja = ""
                 ElseIf wartosci(i).IndexOf("41 2B") > -1 Then
                     Dim rozwaz() As String
                     rozwaz = (wartosci(i).Replace(Chr(10), "")).Substring(5, wartosci(i).Length - 5).Trim.Split(" ")
-                    o2s8prop1.Text = (CInt("&H" & rozwaz(0)) * 256) + (CInt("&H" & rozwaz(1)) * 2) / 65535
-                    o2s8nap1.Text = (CInt("&H" & rozwaz(2)) * 256) + (CInt("&H" & rozwaz(3)) * 8) / 65535
+                    o2s8prop1.Text = ((CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1))) * 2 / 65535
+                    o2s8nap1.Text = ((CInt("&H" & rozwaz(2)) * 256) + CInt("&H" & rozwaz(3))) * 8 / 65535
                     instrukcja = ""
 
                 ElseIf wartosci(i).IndexOf("41 2C") > -1 Then
@@ -404,74 +404,74 @@ Partial Public Class Form1
                     rozwaz = (wartosci(i).Replace(Chr(10), "")).Substring(5, wartosci(i).Length - 5).Trim.Split(" ")
                     ' This four-byte reply follows the same rule: fewer than four tokens throws
                     ' and ends the tick.
-                    o2s1prop2.Text = (CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1)) / 32768
-                    o2s1nat2.Text = (CInt("&H" & rozwaz(2)) * 256) + CInt("&H" & rozwaz(3)) / 256 - 128
+                    o2s1prop2.Text = ((CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1))) / 32768
+                    o2s1nat2.Text = ((CInt("&H" & rozwaz(2)) * 256) + CInt("&H" & rozwaz(3))) / 256 - 128
                     instrukcja = ""
                 ElseIf wartosci(i).IndexOf("41 35") > -1 Then
                     Dim rozwaz() As String
                     rozwaz = (wartosci(i).Replace(Chr(10), "")).Substring(5, wartosci(i).Length - 5).Trim.Split(" ")
-                    o2s2prop2.Text = (CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1)) / 32768
-                    o2s2nat2.Text = (CInt("&H" & rozwaz(2)) * 256) + CInt("&H" & rozwaz(3)) / 256 - 128
+                    o2s2prop2.Text = ((CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1))) / 32768
+                    o2s2nat2.Text = ((CInt("&H" & rozwaz(2)) * 256) + CInt("&H" & rozwaz(3))) / 256 - 128
                     instrukcja = ""
                 ElseIf wartosci(i).IndexOf("41 36") > -1 Then
                     Dim rozwaz() As String
                     rozwaz = (wartosci(i).Replace(Chr(10), "")).Substring(5, wartosci(i).Length - 5).Trim.Split(" ")
-                    o2s3prop2.Text = (CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1)) / 32768
-                    o2s3nat2.Text = (CInt("&H" & rozwaz(2)) * 256) + CInt("&H" & rozwaz(3)) / 256 - 128
+                    o2s3prop2.Text = ((CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1))) / 32768
+                    o2s3nat2.Text = ((CInt("&H" & rozwaz(2)) * 256) + CInt("&H" & rozwaz(3))) / 256 - 128
                     instrukcja = ""
                 ElseIf wartosci(i).IndexOf("41 37") > -1 Then
                     Dim rozwaz() As String
                     rozwaz = (wartosci(i).Replace(Chr(10), "")).Substring(5, wartosci(i).Length - 5).Trim.Split(" ")
-                    o2s4prop2.Text = (CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1)) / 32768
-                    o2s4nat2.Text = (CInt("&H" & rozwaz(2)) * 256) + CInt("&H" & rozwaz(3)) / 256 - 128
+                    o2s4prop2.Text = ((CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1))) / 32768
+                    o2s4nat2.Text = ((CInt("&H" & rozwaz(2)) * 256) + CInt("&H" & rozwaz(3))) / 256 - 128
                     instrukcja = ""
 
                     'O2s5p2,O2s6p2,O2s7p2, O2s8p2
                 ElseIf wartosci(i).IndexOf("41 38") > -1 Then
                     Dim rozwaz() As String
                     rozwaz = (wartosci(i).Replace(Chr(10), "")).Substring(5, wartosci(i).Length - 5).Trim.Split(" ")
-                    o2s5prop2.Text = (CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1)) / 32768
-                    o2s5nat2.Text = (CInt("&H" & rozwaz(2)) * 256) + CInt("&H" & rozwaz(3)) / 256 - 128
+                    o2s5prop2.Text = ((CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1))) / 32768
+                    o2s5nat2.Text = ((CInt("&H" & rozwaz(2)) * 256) + CInt("&H" & rozwaz(3))) / 256 - 128
                     instrukcja = ""
                 ElseIf wartosci(i).IndexOf("41 39") > -1 Then
                     Dim rozwaz() As String
                     rozwaz = (wartosci(i).Replace(Chr(10), "")).Substring(5, wartosci(i).Length - 5).Trim.Split(" ")
-                    o2s6prop2.Text = (CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1)) / 32768
-                    o2s6nat2.Text = (CInt("&H" & rozwaz(2)) * 256) + CInt("&H" & rozwaz(3)) / 256 - 128
+                    o2s6prop2.Text = ((CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1))) / 32768
+                    o2s6nat2.Text = ((CInt("&H" & rozwaz(2)) * 256) + CInt("&H" & rozwaz(3))) / 256 - 128
                     instrukcja = ""
                 ElseIf wartosci(i).IndexOf("41 3A") > -1 Then
                     Dim rozwaz() As String
                     rozwaz = (wartosci(i).Replace(Chr(10), "")).Substring(5, wartosci(i).Length - 5).Trim.Split(" ")
-                    o2s7prop2.Text = (CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1)) / 32768
-                    o2s7nat2.Text = (CInt("&H" & rozwaz(2)) * 256) + CInt("&H" & rozwaz(3)) / 256 - 128
+                    o2s7prop2.Text = ((CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1))) / 32768
+                    o2s7nat2.Text = ((CInt("&H" & rozwaz(2)) * 256) + CInt("&H" & rozwaz(3))) / 256 - 128
                     instrukcja = ""
                 ElseIf wartosci(i).IndexOf("41 3B") > -1 Then
                     Dim rozwaz() As String
                     rozwaz = (wartosci(i).Replace(Chr(10), "")).Substring(5, wartosci(i).Length - 5).Trim.Split(" ")
-                    o2s8prop2.Text = (CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1)) / 32768
-                    o2s8nat2.Text = (CInt("&H" & rozwaz(2)) * 256) + CInt("&H" & rozwaz(3)) / 256 - 128
+                    o2s8prop2.Text = ((CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1))) / 32768
+                    o2s8nat2.Text = ((CInt("&H" & rozwaz(2)) * 256) + CInt("&H" & rozwaz(3))) / 256 - 128
                     instrukcja = ""
 
                     'M1c1,2,3,4
                 ElseIf wartosci(i).IndexOf("41 3C") > -1 Then
                     Dim rozwaz() As String
                     rozwaz = (wartosci(i).Replace(Chr(10), "")).Substring(5, wartosci(i).Length - 5).Trim.Split(" ")
-                    tempm1c1.Text = (CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1)) / 10 - 40
+                    tempm1c1.Text = ((CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1))) / 10 - 40
                     instrukcja = ""
                 ElseIf wartosci(i).IndexOf("41 3D") > -1 Then
                     Dim rozwaz() As String
                     rozwaz = (wartosci(i).Replace(Chr(10), "")).Substring(5, wartosci(i).Length - 5).Trim.Split(" ")
-                    tempm2c1.Text = (CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1)) / 10 - 40
+                    tempm2c1.Text = ((CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1))) / 10 - 40
                     instrukcja = ""
                 ElseIf wartosci(i).IndexOf("41 3E") > -1 Then
                     Dim rozwaz() As String
                     rozwaz = (wartosci(i).Replace(Chr(10), "")).Substring(5, wartosci(i).Length - 5).Trim.Split(" ")
-                    tempm1c2.Text = (CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1)) / 10 - 40
+                    tempm1c2.Text = ((CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1))) / 10 - 40
                     instrukcja = ""
                 ElseIf wartosci(i).IndexOf("41 3F") > -1 Then
                     Dim rozwaz() As String
                     rozwaz = (wartosci(i).Replace(Chr(10), "")).Substring(5, wartosci(i).Length - 5).Trim.Split(" ")
-                    tempm2c2.Text = (CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1)) / 10 - 40
+                    tempm2c2.Text = ((CInt("&H" & rozwaz(0)) * 256) + CInt("&H" & rozwaz(1))) / 10 - 40
                     instrukcja = ""
                 ElseIf wartosci(i).IndexOf("41 42") > -1 Then
                     Dim rozwaz() As String
