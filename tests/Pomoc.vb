@@ -50,7 +50,8 @@ Module Pomoc
         End Using
     End Sub
 
-    ' Połącz with the port typed into the dialog. Returns the message box's text, if one opened.
+    ' Połącz with the port typed into the dialog. Returns the text of the message box, if one
+    ' opened (read from Mono's MessageBoxForm), and closes it.
     Function Polacz(ByVal okno As autoscanner.Form1, ByVal port As String) As String
         Dim dialog = autoscanner.My.MyProject.Forms.laczenie
         AddHandler dialog.Shown, Sub()
