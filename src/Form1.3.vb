@@ -13,9 +13,9 @@ Partial Public Class Form1
             ' recognised.
             TextBox1.Text = konsola
             Dim wartosci() As String
-            ' Splitting on vbCrLf this way can leave a line feed at the start of each piece. That
-            ' is why every branch strips vbLf or Chr(10) before reading the text.
-            wartosci = instrukcja.Split(vbCrLf)
+            ' The split is on the carriage return; line feeds, which an interface with linefeeds on
+            ' sends after it, are removed first, so replies with and without them parse alike.
+            wartosci = instrukcja.Replace(vbLf, "").Split(vbCrLf)
             Dim i As Integer
             ' Each line is tested against the chain below in order, and only the first matching
             ' branch runs. The match is a plain substring search, so a line that contains several

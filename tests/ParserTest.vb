@@ -46,6 +46,14 @@ Public Class ParserTest
     End Sub
 
     <Fact>
+    Sub Odpowiedz_z_CR_LF()
+        NaWlasnymWatku(Sub(okno)
+            Odbierz(okno, "01 0D" & vbCrLf & "41 0D 32 " & vbCrLf)
+            Assert.Equal("50", okno.predkosc.Text)
+        End Sub)
+    End Sub
+
+    <Fact>
     Sub Dwa_bajty()
         NaWlasnymWatku(Sub(okno)
             Odbierz(okno, "01 0C" & vbCr & "41 0C 1A F8 ")
