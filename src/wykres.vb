@@ -138,6 +138,7 @@ Public Class wykres
 
         Dim CzyWychodzisPoza As Integer
 
+        Dim kreska As New Pen(pi.Color)
         For i As Integer = 0 To zmienne1.Length - 1 Step 1
             Try
                 ' For i = 0 the index -1 throws, and the catch starts the first segment at the
@@ -149,8 +150,9 @@ Public Class wykres
             ' The RPM line must be drawn while pi is still red; the B branch below recolours the
             ' same brush green. Each reading is 7.5 px wide, so 41 readings span x from offset -
             ' 7.5 to offset + 300.
-            o.DrawLine(New Pen(pi.Color), CSng(CInt(ComboBox1.Text) + ((i - 1) * 7.5)), CzyWychodzisPoza, CSng(CInt(ComboBox1.Text) + ((i) * 7.5)), Abs(zmienne1(i) - 234))
+            o.DrawLine(kreska, CSng(CInt(ComboBox1.Text) + ((i - 1) * 7.5)), CzyWychodzisPoza, CSng(CInt(ComboBox1.Text) + ((i) * 7.5)), Abs(zmienne1(i) - 234))
         Next
+        kreska.Dispose()
 
 
         If B.SelectedIndex = 0 Then
@@ -195,6 +197,7 @@ Public Class wykres
         If B.SelectedIndex = 0 Then
 
         Else
+            kreska = New Pen(pi.Color)
             For i As Integer = 0 To zmienne2.Length - 1 Step 1
                 Try
                     CzyWychodzisPoza2 = Abs(zmienne2(i - 1) - 234)
@@ -203,10 +206,14 @@ Public Class wykres
                 End Try
                 ' pi is green here whenever B selects a series, so the second line matches its
                 ' labels.
-                o.DrawLine(New Pen(pi.Color), CSng(CInt(ComboBox1.Text) + ((i - 1) * 7.5)), CzyWychodzisPoza2, CSng(CInt(ComboBox1.Text) + ((i) * 7.5)), Abs(zmienne2(i) - 234))
+                o.DrawLine(kreska, CSng(CInt(ComboBox1.Text) + ((i - 1) * 7.5)), CzyWychodzisPoza2, CSng(CInt(ComboBox1.Text) + ((i) * 7.5)), Abs(zmienne2(i) - 234))
             Next
+            kreska.Dispose()
         End If
 
+        pi.Dispose()
+        pioro.Dispose()
+        o.Dispose()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
