@@ -1,5 +1,4 @@
 Partial Class Form1
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip

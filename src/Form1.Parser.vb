@@ -1,6 +1,4 @@
-Imports System.IO.Ports
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Runs on every timer tick and parses whatever reply text is waiting in instrukcja. The whole

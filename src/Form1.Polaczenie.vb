@@ -1,8 +1,4 @@
-Imports System.Threading
-Imports System.IO.IsolatedStorage
-
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         If laczenie.ShowDialog() = DialogResult.OK Then

@@ -1,5 +1,4 @@
 Partial Class Form1
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents Button11 As System.Windows.Forms.Button
     Friend WithEvents Button12 As System.Windows.Forms.Button

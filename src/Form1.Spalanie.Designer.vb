@@ -1,5 +1,4 @@
 Partial Class Form1
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents Label74 As System.Windows.Forms.Label
     Friend WithEvents Label73 As System.Windows.Forms.Label

@@ -1,5 +1,4 @@
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Each data tab has a start and a stop button and a polling timer. Start runs the timer and
