@@ -102,25 +102,20 @@ Partial Public Class Form1
     Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
 
     ''' <summary>
-    ''' A class-level Dim is Private. This field starts at 0 when the form is created, so any read
-    ''' before the first assignment sees 0.
+    ''' 1 from the reset that Połącz sends until its reply has asked for the voltage, else 0.
     ''' </summary>
     Dim tryb As Integer
     ''' <summary>
-    ''' A String field starts as Nothing, not as an empty string. Concatenating it with &amp; treats
-    ''' Nothing as empty, but calling a member such as Length on it throws NullReferenceException.
+    ''' All the text received from the interface, shown in the console log tab.
     ''' </summary>
     Dim konsola As String
     ''' <summary>
-    ''' Unlike its neighbours, this field is Public, so code outside the form can change it between
-    ''' uses. It is Nothing until something assigns it.
+    ''' The received text that Timer1 has not yet parsed.
     ''' </summary>
     Public instrukcja As String
 
     ''' <summary>
-    ''' These seven Integers are separate fields that all start at 0. Nothing in their declarations
-    ''' ties any one of them to a particular timer, so check each use before reusing or renaming
-    ''' one.
+    ''' For each data tab's timer, TimerN_Tick, the index of the next of its PIDs to ask for.
     ''' </summary>
     Private tim2tryb As Integer
     Private tim3tryb As Integer
