@@ -118,39 +118,39 @@ Public Class wykres
         o.DrawLine(pioro, CInt(ComboBox1.Text) - 45 + 300, 0, CInt(ComboBox1.Text) - 45 + 300, 235)
         o.DrawLine(pioro, CInt(ComboBox1.Text) - 45 + 330, 0, CInt(ComboBox1.Text) - 45 + 330, 235)
         o.DrawLine(pioro, CInt(ComboBox1.Text) - 45 + 350, 0, CInt(ComboBox1.Text) - 45 + 350, 235)
-        Dim pi As New SolidBrush(Color.Red)
+        Dim pedzel As New SolidBrush(Color.Red)
         If A.SelectedIndex = 0 Then
             ' The labels follow the rpm / 70 scale. The top, 234 px above the baseline, is 234 *
             ' 70 = 16380 rpm, and each 23 px row is 1610 rpm, about 1.6 thousand.
-            o.DrawString("16.3", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45, -3)
-            o.DrawString("14.7", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45, 18)
-            o.DrawString("13.1", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45, 41)
-            o.DrawString("11.5", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45, 64)
-            o.DrawString("9.9", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45, 87)
-            o.DrawString("8.3", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45, 110)
-            o.DrawString("6.7", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45, 133)
-            o.DrawString("5.1", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45, 156)
-            o.DrawString("3.5", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45, 179)
-            o.DrawString("1.9", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45, 202)
-            o.DrawString("0.3", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45, 225)
-            o.DrawString("0", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45, 235)
+            o.DrawString("16.3", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45, -3)
+            o.DrawString("14.7", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45, 18)
+            o.DrawString("13.1", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45, 41)
+            o.DrawString("11.5", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45, 64)
+            o.DrawString("9.9", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45, 87)
+            o.DrawString("8.3", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45, 110)
+            o.DrawString("6.7", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45, 133)
+            o.DrawString("5.1", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45, 156)
+            o.DrawString("3.5", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45, 179)
+            o.DrawString("1.9", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45, 202)
+            o.DrawString("0.3", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45, 225)
+            o.DrawString("0", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45, 235)
         End If
 
-        Dim CzyWychodzisPoza As Integer
+        Dim poprzedni As Integer
 
-        Dim kreska As New Pen(pi.Color)
+        Dim kreska As New Pen(pedzel.Color)
         For i As Integer = 0 To zmienne1.Length - 1 Step 1
             Try
                 ' For i = 0 the index -1 throws, and the catch starts the first segment at the
                 ' reading's own height, so the line begins flat instead of failing.
-                CzyWychodzisPoza = Abs(zmienne1(i - 1) - 234)
+                poprzedni = Abs(zmienne1(i - 1) - 234)
             Catch bb As Exception
-                CzyWychodzisPoza = Abs(zmienne1(i) - 234)
+                poprzedni = Abs(zmienne1(i) - 234)
             End Try
-            ' The RPM line must be drawn while pi is still red; the B branch below recolours the
+            ' The RPM line must be drawn while pedzel is still red; the B branch below recolours the
             ' same brush green. Each reading is 7.5 px wide, so 41 readings span x from offset -
             ' 7.5 to offset + 300.
-            o.DrawLine(kreska, CSng(CInt(ComboBox1.Text) + ((i - 1) * 7.5)), CzyWychodzisPoza, CSng(CInt(ComboBox1.Text) + ((i) * 7.5)), Abs(zmienne1(i) - 234))
+            o.DrawLine(kreska, CSng(CInt(ComboBox1.Text) + ((i - 1) * 7.5)), poprzedni, CSng(CInt(ComboBox1.Text) + ((i) * 7.5)), Abs(zmienne1(i) - 234))
         Next
         kreska.Dispose()
 
@@ -158,60 +158,60 @@ Public Class wykres
         If B.SelectedIndex = 0 Then
 
         ElseIf B.SelectedIndex = 1 Then
-            pi.Color = Color.FromArgb(255, 0, 255, 0)
+            pedzel.Color = Color.Lime
             ' 234 px / 0.92 is about 254 km/h at the top of the scale.
-            o.DrawString("255", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45 + 350, -3)
-            o.DrawString("230", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45 + 350, 18)
-            o.DrawString("205", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45 + 350, 41)
-            o.DrawString("180", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45 + 350, 64)
-            o.DrawString("155", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45 + 350, 87)
-            o.DrawString("130", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45 + 350, 110)
-            o.DrawString("105", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45 + 350, 133)
-            o.DrawString("80", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45 + 350, 156)
-            o.DrawString("55", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45 + 350, 179)
-            o.DrawString("30", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45 + 350, 202)
-            o.DrawString("5", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45 + 350, 225)
-            o.DrawString("0", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45 + 350, 235)
+            o.DrawString("255", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45 + 350, -3)
+            o.DrawString("230", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45 + 350, 18)
+            o.DrawString("205", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45 + 350, 41)
+            o.DrawString("180", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45 + 350, 64)
+            o.DrawString("155", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45 + 350, 87)
+            o.DrawString("130", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45 + 350, 110)
+            o.DrawString("105", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45 + 350, 133)
+            o.DrawString("80", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45 + 350, 156)
+            o.DrawString("55", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45 + 350, 179)
+            o.DrawString("30", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45 + 350, 202)
+            o.DrawString("5", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45 + 350, 225)
+            o.DrawString("0", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45 + 350, 235)
 
         ElseIf B.SelectedIndex = 2 Then
-            pi.Color = Color.FromArgb(255, 0, 255, 0)
+            pedzel.Color = Color.Lime
             ' The top of the scale is (234 - 40) / 0.905, about 214 °C, and each 23 px row is
             ' about 25 °C.
-            o.DrawString("+215", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45 + 350, -3)
-            o.DrawString("+189", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45 + 350, 18)
-            o.DrawString("+164", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45 + 350, 41)
-            o.DrawString("+139", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45 + 350, 64)
-            o.DrawString("+113", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45 + 350, 87)
-            o.DrawString("+88", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45 + 350, 110)
-            o.DrawString("+62", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45 + 350, 133)
-            o.DrawString("+37", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45 + 350, 156)
-            o.DrawString("+12", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45 + 350, 179)
-            o.DrawString("-14", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45 + 350, 202)
-            o.DrawString("-40", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45 + 350, 225)
-            o.DrawString("-45", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pi, CInt(ComboBox1.Text) - 45 + 350, 235)
+            o.DrawString("+215", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45 + 350, -3)
+            o.DrawString("+189", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45 + 350, 18)
+            o.DrawString("+164", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45 + 350, 41)
+            o.DrawString("+139", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45 + 350, 64)
+            o.DrawString("+113", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45 + 350, 87)
+            o.DrawString("+88", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45 + 350, 110)
+            o.DrawString("+62", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45 + 350, 133)
+            o.DrawString("+37", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45 + 350, 156)
+            o.DrawString("+12", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45 + 350, 179)
+            o.DrawString("-14", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45 + 350, 202)
+            o.DrawString("-40", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45 + 350, 225)
+            o.DrawString("-45", New Font("arial", 10, FontStyle.Regular, GraphicsUnit.Pixel), pedzel, CInt(ComboBox1.Text) - 45 + 350, 235)
         End If
 
-        Dim CzyWychodzisPoza2 As Integer
+        Dim poprzedni2 As Integer
 
 
         If B.SelectedIndex = 0 Then
 
         Else
-            kreska = New Pen(pi.Color)
+            kreska = New Pen(pedzel.Color)
             For i As Integer = 0 To zmienne2.Length - 1 Step 1
                 Try
-                    CzyWychodzisPoza2 = Abs(zmienne2(i - 1) - 234)
+                    poprzedni2 = Abs(zmienne2(i - 1) - 234)
                 Catch bb As Exception
-                    CzyWychodzisPoza2 = Abs(zmienne2(i) - 234)
+                    poprzedni2 = Abs(zmienne2(i) - 234)
                 End Try
-                ' pi is green here whenever B selects a series, so the second line matches its
+                ' pedzel is green here whenever B selects a series, so the second line matches its
                 ' labels.
-                o.DrawLine(kreska, CSng(CInt(ComboBox1.Text) + ((i - 1) * 7.5)), CzyWychodzisPoza2, CSng(CInt(ComboBox1.Text) + ((i) * 7.5)), Abs(zmienne2(i) - 234))
+                o.DrawLine(kreska, CSng(CInt(ComboBox1.Text) + ((i - 1) * 7.5)), poprzedni2, CSng(CInt(ComboBox1.Text) + ((i) * 7.5)), Abs(zmienne2(i) - 234))
             Next
             kreska.Dispose()
         End If
 
-        pi.Dispose()
+        pedzel.Dispose()
         pioro.Dispose()
         o.Dispose()
     End Sub
@@ -220,9 +220,7 @@ Public Class wykres
         ' The button's FlatStyle serves as the on/off flag. While it is Flat, the black form
         ' background is keyed transparent.
         If Button1.FlatStyle = Windows.Forms.FlatStyle.Flat Then
-            ' A new Color is Color.Empty, which clears the transparency key.
-            Dim zx As New System.Drawing.Color
-            Me.TransparencyKey = zx
+            Me.TransparencyKey = Color.Empty
             Button1.FlatStyle = Windows.Forms.FlatStyle.Standard
         Else
             Me.TransparencyKey = Color.Black
